@@ -1,0 +1,19 @@
+Partial Public Class Form3
+    Inherits System.Windows.Forms.Form
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.SuspendLayout()
+        '
+        'Form3
+        '
+        Me.ClientSize = New System.Drawing.Size(292, 173)
+        Me.Name = "Form3"
+        Me.Text = "Skins2"
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class
