@@ -1,4 +1,4 @@
-' Both jobs go through one shown main window at a time: WinForms under Mono is kept on one test class.
+' Both tests show a main window, one at a time: WinForms under Mono is kept to one test class.
 Public Class frmMainTests
 
     <Fact>
